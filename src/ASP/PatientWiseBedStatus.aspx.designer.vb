@@ -2,6 +2,7 @@ Namespace ASP
 
     Public Class ip_patientwisebedstatus_aspx
         Inherits Global.IP_Patient_Wise_Bed_Status
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
 
