@@ -20,7 +20,7 @@ Partial Class IP_Patient_Wise_Bed_Status
         Dim patno As String = txtpatno.Text
         Dim pat As PatientBLL = New PatientBLL
         patno = pat.PatientNumberConvert(patno.Trim())
-        If txtpatno.Text = "" Then
+        If patno = "" Then
             genfun.RunScript(Me, "ShowError('Warning','Please enter Patient ID ');", False)
             txtpatno.Focus()
             Exit Sub
@@ -69,7 +69,7 @@ Partial Class IP_Patient_Wise_Bed_Status
             ' The hidden field keeps the admission number on the page across postbacks.
             hdnipno.Value = ipno
             Dim dt2 As DataTable = IPAdmission.getpatdetails(ipno.ToString)
-            ' With no detail rows, the boxes and the bed list keep whatever they showed before.
+            ' With no detail rows, the screen is cleared as for a patient not admitted.
             If dt2.Rows.Count > 0 Then
                 ' Replaces the typed number with the stored one.
                 txtpatno.Text = dt2.Rows(0)("pt_no").ToString
@@ -78,6 +78,15 @@ Partial Class IP_Patient_Wise_Bed_Status
                 txtdocname.Text = dt2.Rows(0)("doc_name").ToString
                 rptbed.DataSource = dt2
                 rptbed.DataBind()
+            Else
+                genfun.RunScript(Me, "ShowError('Warning','Patient not Admitted ');", False)
+                rptbed.DataSource = dt1
+                rptbed.DataBind()
+                txtpatno.Text = ""
+                txtsurname.Text = ""
+                txtpatname.Text = ""
+                txtdocname.Text = ""
+                txtpatno.Focus()
             End If
         End If
 

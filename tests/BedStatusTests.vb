@@ -62,6 +62,7 @@ Public Class BedStatusTests
     <InlineData("P1003", "Patient not Admitted ")>
     <InlineData("P1004", "Patient not Admitted ")>
     <InlineData("P1005", "Patient not Admitted ")>
+    <InlineData("P1006", "Patient not Admitted ")>
     Public Sub Search_ThatFails_WarnsAndEmptiesTheForm(ByVal patno As String, ByVal warning As String)
         Dim browser As Browser = New Browser
         browser.SignIn("HC01")

@@ -12,12 +12,12 @@ CREATE TABLE bedmovementdetail (rmd_rmcid INT, rmd_occupdate DATETIME, rmd_reles
 
 INSERT INTO salutation VALUES (1, 'Mr.'), (2, 'Mrs.'), (3, 'Ms.');
 INSERT INTO patient VALUES ('P1001', 1, 'John Mathew'), ('P1002', 2, 'Mary Thomas'), ('P1003', 3, 'Anu Varghese'),
-  ('P1004', 1, 'Ravi Kumar'), ('P1005', 2, 'Leela Nair');
+  ('P1004', 1, 'Ravi Kumar'), ('P1005', 2, 'Leela Nair'), ('P1006', 1, 'Joseph Paul');
 INSERT INTO doctor VALUES (1, 'Dr. Susan George'), (2, 'Dr. Arun Menon');
--- P1003 was never admitted; P1004's admission has no IP number yet; P1005 was admitted only at HC02.
+-- P1003 was never admitted; P1004's admission has no IP number yet; P1005 was admitted only at HC02; P1006 has no bed yet.
 INSERT INTO ipadmission VALUES (1, 'IP0001', 'P1001', 'HC01', 1, '2026-01-05 09:00'), (2, 'IP0002', 'P1002', 'HC01', 2, '2026-11-20 10:30'),
   (3, 'IP0003', 'P1005', 'HC02', 2, '2026-11-25 08:15'), (4, NULL, 'P1004', 'HC01', 1, '2026-12-01 11:00'),
-  (5, 'IP0005', 'P1001', 'HC01', 2, '2026-11-28 14:00');
+  (5, 'IP0005', 'P1001', 'HC01', 2, '2026-11-28 14:00'), (6, 'IP0006', 'P1006', 'HC01', 1, '2026-12-14 18:00');
 INSERT INTO nursingstation VALUES (1, 'NS-1'), (2, 'ICU');
 INSERT INTO roomtype VALUES (1, 'General Ward'), (2, 'Private Room'), (3, 'Intensive Care');
 INSERT INTO bed VALUES ('B101', 1, 1), ('B102', 1, 1), ('B201', 1, 2), ('ICU1', 2, 3), ('ICU2', 2, 3);
