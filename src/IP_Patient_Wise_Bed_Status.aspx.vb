@@ -68,7 +68,7 @@ Partial Class IP_Patient_Wise_Bed_Status
         Else
             ' The hidden field keeps the admission number on the page across postbacks.
             hdnipno.Value = ipno
-            Dim dt2 As DataTable = IPAdmission.getpatdetails(ipno.ToString)
+            Dim dt2 As DataTable = IPAdmission.getpatdetails(ipno)
             ' With no detail rows, the screen is cleared as for a patient not admitted.
             If dt2.Rows.Count > 0 Then
                 ' Replaces the typed number with the stored one.
