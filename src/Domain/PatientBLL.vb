@@ -6,7 +6,7 @@ Namespace Cylaza.Mediware.CAS.Domain
         ''' The patient number in the form the patient table stores it.
         ''' </summary>
         Public Function PatientNumberConvert(ByVal patno As String) As String
-            Return patno.Trim().ToUpper()
+            Return patno.ToUpper()
         End Function
     End Class
 End Namespace
